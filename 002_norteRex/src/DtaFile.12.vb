@@ -6,12 +6,6 @@ Partial Public Class DtaFile
 
 
         ''' <summary>
-        ''' The auto-property's backing field _bankCode is read directly in CalcIBAN. Setting
-        ''' BankCode therefore changes the bank code used for the check-digit test and for the IBAN.
-        ''' </summary>
-        Public Property BankCode As String
-
-        ''' <summary>
         ''' Selected by the bank's IBAN rule code. Codes that share a handler differ only in the
         ''' last two digits. KontoNr is ByRef, so a rule can rewrite the account number that
         ''' CalcIBAN then uses. A rule can also set _IBAN directly. Returning False aborts CalcIBAN.

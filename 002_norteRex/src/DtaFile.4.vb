@@ -19,14 +19,14 @@ Partial Public Class DtaFile
 
 #Region "Get"
         ''' <summary>
-        ''' Uses _Blz. Field 5 of the pipe-separated record is the BIC. A missing record or too
+        ''' Uses sBlz. Field 5 of the pipe-separated record is the BIC. A missing record or too
         ''' few fields gives "".
         ''' </summary>
         Private Function GetBIC(ByVal sBlz As String) As String
             Dim s As String
 
             Try
-                s = My.Resources.ResourceManager.GetString("DE" & _Blz)
+                s = My.Resources.ResourceManager.GetString("DE" & sBlz)
                 GetBIC = s.Split(New Char() {"|"c})(5)
 
             Catch ex As Exception
@@ -36,9 +36,9 @@ Partial Public Class DtaFile
         End Function
 
         Private Sub Clear()
-            _Blz = ""
+            _bankCode = ""
             _Name = ""
-            _Pz = ""
+            _checkMethod = ""
             _Institut = ""
             _Plz = ""
             _Ort = ""
@@ -61,14 +61,14 @@ Partial Public Class DtaFile
             If Not bInit Then
                 Dim InitDta As New DtaFile()
             End If
-            Blz = ""
+            BankCode = ""
         End Sub
 
         Public Sub New(ByVal Blz As String)
             If Not bInit Then
                 Dim InitDta As New DtaFile()
             End If
-            Me.Blz = Blz
+            Me.BankCode = Blz
         End Sub
 
 

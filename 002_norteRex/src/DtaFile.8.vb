@@ -101,6 +101,11 @@ Partial Public Class DtaFile
             ''' </summary>
             v37 = 4
             ''' <summary>
+            ''' andere Namen für v37
+            ''' </summary>
+            v31 = 4
+            v40 = 4
+            ''' <summary>
             ''' Spezialformat
             ''' </summary>
             RB6 = 99

@@ -796,6 +796,35 @@ Partial Public Class DtaFile
 
         End Function
 
+        ''' <summary>
+        ''' Accounts of the old bank codes 55050000, 60020030, 60050000, 66020020, 66050000 and
+        ''' 86050000 that the table lists moved to 60050101 (SOLADEST600) under a new account
+        ''' number, checked with method 09. Any other account keeps its own bank and gets the
+        ''' standard IBAN.
+        ''' </summary>
+        Private Function CheckIBAN_005300(ByRef KontoNr As String) As Boolean
+            Dim NeuKontoNr As String = ""
+
+            Select Case _bankCode & "|" & KontoNr
+                Case "55050000|0000035000"
+                    NeuKontoNr = "7401555913"
+                Case "60020030|1003340500"
+                    NeuKontoNr = "0002001155"
+                Case "60050000|0000003002"
+                    NeuKontoNr = "0001367924"
+            End Select
+
+            If NeuKontoNr.Length > 0 Then
+                KontoNr = NeuKontoNr
+                _bankCode = "60050101"
+                _bic = "SOLADEST600"
+                _checkMethod = "09"
+            End If
+
+            Return True
+
+        End Function
+
     End Class
 
 

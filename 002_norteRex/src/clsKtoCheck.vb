@@ -19,6 +19,18 @@ Friend Partial Class clsKtoCheck
         End While
         Return KontoNr
     End Function
+    ''' <summary>
+    ''' Runs the Check_Methode_ that the two-character method code names, for the account
+    ''' KontoNr of the bank Blz. A code without such a method (e.g. "09") gives KtoNoCheck.
+    ''' </summary>
+    Public Function CheckKonto(ByVal Blz As String, ByVal KontoNr As String, ByVal Method As String) As KtoResult
+        Dim Methode As Reflection.MethodInfo = Me.GetType().GetMethod("Check_Methode_" & Method)
+        _bankCode = Blz
+        Me.KontoNr = KontoNr
+        _NewKontoNr = ""
+        If Methode Is Nothing Then Return KtoResult.KtoNoCheck
+        Return CType(Methode.Invoke(Me, New Object() {KontoNr}), KtoResult)
+    End Function
     Public ReadOnly Property NewKontoNr() As String
         Get
             Return _NewKontoNr

@@ -1,5 +1,11 @@
 Module modBasic
     ''' <summary>
+    ''' Alignment for FillString's Pos: Rechts (0) aligns right, padding on the left.
+    ''' </summary>
+    Public Enum Ausrichtung
+        Rechts = 0
+    End Enum
+    ''' <summary>
     ''' Longer input is cut to Length. Shorter input is padded on the left when Pos is 0, otherwise
     ''' on the right, e.g. FillString("42", 5, "0", 0) gives "00042".
     ''' </summary>
