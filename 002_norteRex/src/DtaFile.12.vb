@@ -43,6 +43,7 @@ Partial Public Class DtaFile
                 Case "002700" : Return ApplyCheckPzBank32060362(KontoNr)
                 Case "002800" : Return MapBankCode25050299(KontoNr)
                 Case "002900" : Return NormalizeAccountPrefix(KontoNr)
+                Case "003000" : Return ValidateAccountNumber(KontoNr)
                 Case "003100", "003101" : Return CheckIbanRule3101(KontoNr)
                 Case "003200" : Return CheckIbanRule3200(KontoNr)
                 Case "003300", "003301" : Return NormalizeTestAccount70020270(KontoNr)
@@ -68,6 +69,7 @@ Partial Public Class DtaFile
                 Case "005300" : Return CheckIBAN_005300(KontoNr)
                 Case "005400", "005401" : Return NormalizeAccountNumber(KontoNr)
                 Case "005500" : Return SetBankDefaults(KontoNr)
+                Case "005600" : Return ValidateAccountNumber2(KontoNr)
                 Case "005700" : Return ReplaceLegacyBlz(KontoNr)
                 Case Else : Return True
             End Select
@@ -102,6 +104,9 @@ Partial Public Class DtaFile
                 If _ErrCode = 0 Then _ErrCode = renvefenDTAErrCode.ErrorBlzNotFound
                 Return False
             End If
+
+            ' An error left by an earlier call on this item is not this account's.
+            _ErrCode = renvefenDTAErrCode.ErrorNone
 
             ' bei Nachfolge-BLZ richtigen Wert eintragen, nicht anwenden bei 31er-Version!
             If (String.IsNullOrEmpty(_NachfolgeBlz) = False AndAlso _
