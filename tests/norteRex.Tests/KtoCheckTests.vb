@@ -3,6 +3,7 @@ Public Class KtoCheckTests
     <Theory>
     <InlineData("50010517", "1234567897", True)>
     <InlineData("50010517", "1234567890", False)>
+    <InlineData("10010010", "1234567890", False)>
     <InlineData("10070000", "123456600", True)>
     <InlineData("10070000", "123456700", False)>
     Public Sub CheckKontoNrRunsTheBanksMethod(Blz As String, KtoNr As String, Valid As Boolean)
