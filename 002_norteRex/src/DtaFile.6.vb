@@ -213,9 +213,9 @@ Partial Public Class DtaFile
             _ExctnDate(_PmtInfCount) = ExctnDate
             _ExctnTime(_PmtInfCount) = ExctnTime
             If Len(ExctnTime) > 0 Then
-                ' dat is reused here for the UTC timestamp. For example, 14:30 local at UTC+1
-                ' gives "...T13:30:00.000Z".
-                dat = Replace(Datum.ToUniversalTime().ToString("yyyy-MM-dd HH:mm:ss"), " ", "T") & ".000Z"
+                ' dat is reused here for the UTC timestamp of the block's date and time, which
+                ' may come from CreateFile. For example, 14:30 local at UTC+1 gives "...T13:30:00.000Z".
+                dat = Replace(CDate(ExctnDate & " " & ExctnTime).ToUniversalTime().ToString("yyyy-MM-dd HH:mm:ss"), " ", "T") & ".000Z"
             Else
                 dat = ""
             End If
