@@ -313,7 +313,7 @@ Partial Public Class DtaFile
                             sBuilder.Append(Info(5) & "<br>" & Info(4))
                         End If
                         ' The euro suffix is dropped in the table cell.
-                        sBuilder.Append("</td><td align='top' nowrap='nowrap'>" & Info(2).Replace(" €", "") & "<br>" & Info(1) & "</td>")
+                        sBuilder.Append("</td><td align='top' nowrap='nowrap'>" & Info(2).Replace(" &euro;", "") & "<br>" & Info(1) & "</td>")
                         If PaymentKind = "L" Then sBuilder.Append("<td valign='top'>" & Info(7) & "<br>" & Info(8) & "</td>")
                         sBuilder.AppendLine("<td valign='top'>" & Info(6) & "</td></tr>")
                     Else
