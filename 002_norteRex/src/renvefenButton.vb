@@ -1,6 +1,3 @@
-Imports System.ComponentModel
-Imports System.Drawing.Drawing2D
-
 ''' <summary>
 ''' A button that paints itself: a gradient and a border per state (normal, hover, pressed,
 ''' checked = its popup menu is open, disabled) in the look of ButtonStyle, optionally with an

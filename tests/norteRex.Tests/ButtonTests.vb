@@ -1,6 +1,3 @@
-Imports System.Reflection
-Imports System.Runtime.ExceptionServices
-
 Public Class ButtonTests
     Implements IDisposable
     Private ReadOnly Form As New Form

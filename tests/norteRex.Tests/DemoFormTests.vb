@@ -1,7 +1,3 @@
-Imports System.ComponentModel
-Imports System.Reflection
-Imports System.Threading
-
 ''' <summary>The demo program's window, shown under Xvfb and driven through its own controls.</summary>
 Public Class DemoFormTests
     Implements IDisposable

@@ -1,5 +1,3 @@
-Imports norteRex.DtaFile.SEPA
-
 Public Class SepaTests
     Private Const IBAN1 As String = "DE89370400440532013000"
     Private Const IBAN2 As String = "DE02120300000000202051"

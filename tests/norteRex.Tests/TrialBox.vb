@@ -1,5 +1,3 @@
-Imports System.Threading
-
 ''' <summary>
 ''' Closes the library's modal "Testversion" box the way a user clicks OK: a background thread
 ''' watches the open forms and closes each trial box it finds. The licence state is untouched.
