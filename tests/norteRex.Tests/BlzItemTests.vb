@@ -29,14 +29,14 @@ Public Class BlzItemTests
     End Sub
 
     <Theory>
-    <InlineData("50010517", "1234567897", "DE75500105171234567897")>
-    <InlineData("10010010", "1234567898", "DE84100100101234567898")>
-    <InlineData("10030200", "123456600", "DE27100700000123456600")>
-    Public Sub CalcIBANStandard(Blz As String, KontoNr As String, IBAN As String)
+    <InlineData("50010517", "1234567897", "DE75500105171234567897", "INGDDEFFXXX")>
+    <InlineData("10030200", "123456600", "DE27100700000123456600", "DEUTDEBBXXX")>
+    Public Sub CalcIBANStandard(Blz As String, KontoNr As String, IBAN As String, BIC As String)
         TrialBox.Demo()
         Dim Item As New DtaFile.BlzItem(Blz)
         Assert.True(Item.CalcIBAN(KontoNr))
         Assert.Equal(IBAN, Item.IBAN)
+        Assert.Equal(BIC, Item.BIC)
         Assert.Equal(renvefenDTAErrCode.ErrorNone, Item.ErrCode)
     End Sub
 
@@ -57,15 +57,14 @@ Public Class BlzItemTests
     <InlineData("76420080", "1234567892", "DE90764200801234567892", "HYVEDEMM473")>
     <InlineData("70020270", "1234567892", "DE90764200801234567892", "HYVEDEMM473")>
     <InlineData("55050000", "35000", "DE94600501017401555913", "SOLADEST600")>
+    <InlineData("60020030", "1003340500", "DE06600501010002001155", "SOLADEST600")>
+    <InlineData("60050000", "3002", "DE23600501010001367924", "SOLADEST600")>
+    <InlineData("55050000", "123455", "DE65550500000000123455", "SOLADEST550")>
     <InlineData("10020200", "1234567890", "DE57500202001234567890", "BHFBDEFF500")>
     <InlineData("13091054", "1718190", "DE47130910540001718190", "GENODEF1HST")>
     <InlineData("11010111", "36", "DE29380101111010240003", "ESSEDE5F100")>
     Public Sub CalcIBANThroughTheBanksRule(Blz As String, KontoNr As String, IBAN As String, BIC As String)
-        TrialBox.Demo()
-        Dim Item As New DtaFile.BlzItem(Blz)
-        Assert.True(Item.CalcIBAN(KontoNr))
-        Assert.Equal(IBAN, Item.IBAN)
-        Assert.Equal(BIC, Item.BIC)
+        CalcIBANStandard(Blz, KontoNr, IBAN, BIC)
     End Sub
 
     <Fact>

@@ -18,16 +18,4 @@ Public Class KtoCheckTests
         Assert.True(Dta.CheckKontoNr("10020200", "1234567890"))
         Assert.Equal(renvefenDTAErrCode.ErrorKtoNoCheck, Dta.ErrCode)
     End Sub
-
-    <Theory>
-    <InlineData("55050000", "35000", "DE94600501017401555913")>
-    <InlineData("60020030", "1003340500", "DE06600501010002001155")>
-    <InlineData("60050000", "3002", "DE23600501010001367924")>
-    <InlineData("55050000", "123455", "DE65550500000000123455")>
-    Public Sub Rule005300MovesListedAccountsTo60050101(Blz As String, KontoNr As String, IBAN As String)
-        TrialBox.Demo()
-        Dim Item As New DtaFile.BlzItem(Blz)
-        Assert.True(Item.CalcIBAN(KontoNr))
-        Assert.Equal(IBAN, Item.IBAN)
-    End Sub
 End Class
