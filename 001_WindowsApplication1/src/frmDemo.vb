@@ -147,6 +147,7 @@ Public Class frmDemo
         Dim gr As New Drawing2D.LinearGradientBrush(Panel2.ClientRectangle, Color.FromArgb(255, 231, 162), _
             Color.FromArgb(255, 172, 66), Drawing2D.LinearGradientMode.Vertical)
         e.Graphics.FillRectangle(gr, Panel2.ClientRectangle)
+        gr.Dispose()
         e.Graphics.DrawLine(Pens.Black, 0, 0, Panel2.Width, 0)
     End Sub
 
