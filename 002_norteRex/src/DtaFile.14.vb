@@ -188,7 +188,7 @@ Partial Public Class DtaFile
                 ' written later.
                 If Datum.Hour = 0 And Datum.Minute = 0 Then
                 Else
-                    strTime = Datum.ToString("HH:mm")
+                    strTime = Datum.ToString("HH:mm:ss")
                 End If
             End If
             _ExctnDate(_PmtInfCount) = strDate
@@ -201,7 +201,7 @@ Partial Public Class DtaFile
             End If
             If RefId.Trim().Length > 0 Then
                 _paymentInfoIds(_PmtInfCount) = RefId.Trim()
-            ElseIf _PmtInfCount = 0 And _paymentInfoIds(_PmtInfCount).Length = 0 Then
+            ElseIf _paymentInfoIds(_PmtInfCount).Length = 0 Then
                 _paymentInfoIds(_PmtInfCount) = modBasic.FillString(CStr(_PmtInfCount + 1), 4, "0", 0)
             End If
 
@@ -278,7 +278,7 @@ Partial Public Class DtaFile
                         ' A date and time is written only for real-time transfers from format
                         ' 3 on, and only when a time was given.
                         If Len(_ExctnTime(_PmtInfCount)) > 0 Then 'date and time
-                            strReturn = strReturn & AddSpace(5) & "<ReqdExctnDt><DtTm>" & _ExctnDate(_PmtInfCount) & "T" & _ExctnTime(_PmtInfCount) & ".000Z</DtTm></ReqdExctnDt>" & AddCrLf()
+                            strReturn = strReturn & AddSpace(5) & "<ReqdExctnDt><DtTm>" & _ExctnDate(_PmtInfCount) & "T" & _ExctnTime(_PmtInfCount) & "</DtTm></ReqdExctnDt>" & AddCrLf()
                         Else
                             strReturn = strReturn & AddSpace(5) & "<ReqdExctnDt><Dt>" & _ExctnDate(_PmtInfCount) & "</Dt></ReqdExctnDt>" & AddCrLf()
                         End If
