@@ -213,7 +213,7 @@ Partial Public Class DtaFile
                     KontoNr = "0008010001"
                     _checkMethod = "09"
                 Case "0000047800"
-                    KontoNr = "000047803"
+                    KontoNr = "0000047803"
                     _checkMethod = "09"
                 Case Else
 
