@@ -8,6 +8,7 @@ Partial Public Class DtaFile
 
 
         Private _Data As List(Of String)
+        Private _PmtInfClosed As Boolean
 
         ''' <summary>
         ''' Opens one payment block per account. The first call also writes the XML prolog and
@@ -61,7 +62,7 @@ Partial Public Class DtaFile
                 ' The service level is copied once here. Changing _ServiceLevelCode after the
                 ' first block does not affect later blocks.
                 _serviceLevel = _ServiceLevelCode
-            Else
+            ElseIf Not _PmtInfClosed Then
                 'subsequent call --> finish last account block 
                 Try
                     'Xml -->
@@ -141,6 +142,7 @@ Partial Public Class DtaFile
                         File.WriteAllText(_Filename, dat, _Encoding)
                         _XMLData = New StringBuilder
                     End If
+                    _PmtInfClosed = True
                 Catch ex As Exception
                     _ErrCode = renvefenDTAErrCode.ErrorSEPAWriteData
                     Return False
@@ -467,9 +469,17 @@ Partial Public Class DtaFile
                     _Data = New List(Of String)
                 End If
                 _PmtInfCount += 1
+                _PmtInfClosed = False
                 _FileInitOk = True
                 Return True
             Else
+                _DebKredName.RemoveAt(_PmtInfCount)
+                _DebKredBIC.RemoveAt(_PmtInfCount)
+                _DebKredIBAN.RemoveAt(_PmtInfCount)
+                If PaymentKind <> "G" Then
+                    CreditorIds.RemoveAt(_PmtInfCount)
+                    _PmtSeqType.RemoveAt(_PmtInfCount)
+                End If
                 _FileInitOk = False
                 _ErrCode = renvefenDTAErrCode.ErrorSEPAWriteData
                 Return False
