@@ -326,7 +326,7 @@ Partial Public Class DtaFile
             If _bankCode = "68051310" Then
 
                 _bankCode = "68052328"
-                _bic = "SOLDAS1STF"
+                _bic = "SOLADES1STF"
 
             End If
 
@@ -373,6 +373,7 @@ Partial Public Class DtaFile
             If Left(KontoNr, 2) <> "00" Then
 
                 _ErrCode = renvefenDTAErrCode.ErrorSEPACalcIBANNoUsage
+                ret = False
 
             Else
 
@@ -381,6 +382,7 @@ Partial Public Class DtaFile
                 If Val(Mid(KontoNr, 6)) >= 0 And Val(Mid(KontoNr, 6)) < 1000 Then
 
                     _ErrCode = renvefenDTAErrCode.ErrorSEPACalcIBANNoUsage
+                    ret = False
 
                 Else
 
@@ -395,6 +397,7 @@ Partial Public Class DtaFile
                             If Mid(KontoNr, 6, 1) <> "0" Then
 
                                 _ErrCode = renvefenDTAErrCode.ErrorSEPACalcIBANNoUsage
+                                ret = False
 
                             End If
 
@@ -420,6 +423,7 @@ Partial Public Class DtaFile
                 If Val(Mid(KontoNr, 6)) >= 0 And Val(Mid(KontoNr, 6)) < 1000 Then
 
                     _ErrCode = renvefenDTAErrCode.ErrorSEPACalcIBANNoUsage
+                    ret = False
 
                 Else
 
@@ -432,6 +436,7 @@ Partial Public Class DtaFile
                             If Mid(KontoNr, 6, 1) <> "0" Then
 
                                 _ErrCode = renvefenDTAErrCode.ErrorSEPACalcIBANNoUsage
+                                ret = False
 
                             End If
 
@@ -453,6 +458,7 @@ Partial Public Class DtaFile
                     If Not (c >= 4400001 And c <= 4499999) Then
 
                         _ErrCode = renvefenDTAErrCode.ErrorSEPACalcIBANNoUsage
+                        ret = False
 
                     End If
 
@@ -460,6 +466,7 @@ Partial Public Class DtaFile
 
                     ' An account with exactly one leading zero is always rejected here.
                     _ErrCode = renvefenDTAErrCode.ErrorSEPACalcIBANNoUsage
+                    ret = False
 
                 End If
 
