@@ -104,7 +104,7 @@ Partial Friend Class clsKtoCheck
         ElseIf Rest = 10 Then
             Rest = 0
             If LastDigit = Rest Then
-                Result = KtoResult.KtoNoCheck
+                Result = KtoResult.KtoInvalid
                 If ProvInd = 8 Or ProvInd = 9 Then
                     Result = KtoResult.KtoValid
                 End If
