@@ -609,12 +609,12 @@ Partial Friend Class clsKtoCheck
 
     'Geschäftskonto-Kennzeichen „93“ (Abbuchung) 
 
-    If KontoNr >= "9300000000" And KontoNr <= "9399999999" Then
+    If FillKontoNr(KontoNr) >= "9300000000" And FillKontoNr(KontoNr) <= "9399999999" Then
       Check_Methode_69 = KtoResult.KtoNoCheck
     Else
       ' Numbers 97xxxxxxxx skip method 28 and go straight to method 27. All others reach method 27
       ' only if method 28 returns KtoInvalid.
-      If KontoNr < "9700000000" Or KontoNr > "9799999999" Then
+      If FillKontoNr(KontoNr) < "9700000000" Or FillKontoNr(KontoNr) > "9799999999" Then
         Check_Methode_69 = Check_Methode_28(KontoNr)
         'kein Geschäftskonto
       End If
