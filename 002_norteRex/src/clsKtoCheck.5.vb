@@ -560,6 +560,7 @@ Partial Friend Class clsKtoCheck
         ' Stelle Suchen innerhalb der Grundnummer
         Stelle = 4
         Do While GewichtA(Stelle) = 0
+            If Stelle = 10 Then Exit Function
             Stelle += 1
         Loop
         Wichtung = Stelle Mod 2
