@@ -17,8 +17,8 @@ Partial Friend Class clsKtoCheck
         End If
 
         'Test für Filibr. Ausnahmen Methode A bzw. B
-        If InStr("12368", Mid(KontoNr, 8, 1)) > 0 Then
-            ' A digit 1, 2, 3, 6 or 8 at position 8 is accepted without any checksum.
+        If InStr("1236", Mid(KontoNr, 8, 1)) > 0 Then
+            ' A digit 1, 2, 3 or 6 at position 8 is accepted without any checksum.
             ret = KtoResult.KtoValid
         Else
             ret = Check_Methode_06(KontoNr)
