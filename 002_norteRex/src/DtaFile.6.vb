@@ -226,11 +226,11 @@ Partial Public Class DtaFile
                 'init the new PmtInf-array entries with the values from the first account 
                 PaymentInfoIds.Add("")
             End If
-            ' A blank RefId keeps the existing entry. Only the first block gets an id
-            ' generated from the block number 1 when no id was preset.
+            ' A blank RefId keeps the existing entry. A block without a preset id gets one
+            ' generated from its block number, e.g. "0002" for the second block.
             If RefId.Trim.Length > 0 Then
                 PaymentInfoIds(_PmtInfCount) = RefId.Trim
-            ElseIf _PmtInfCount = 0 And PaymentInfoIds(_PmtInfCount).Length = 0 Then
+            ElseIf PaymentInfoIds(_PmtInfCount).Length = 0 Then
                 PaymentInfoIds(_PmtInfCount) = modBasic.FillString(CStr(_PmtInfCount + 1), 4, "0", 0)
             End If
             ' These Add calls rely on each list holding exactly _PmtInfCount entries before
