@@ -719,15 +719,15 @@ Partial Public Class DtaFile
 
                 _ExctnDate.Add(Datum.ToString("yyyy-MM-dd"))
 
-                ' A time is only stored when it is not midnight, and seconds are ignored:
-                ' 00:00 gives "", 14:05 gives "14:05".
+                ' A time is only stored when it is not midnight: 00:00 gives "", 14:05 gives
+                ' "14:05:00".
                 If Datum.Hour = 0 And Datum.Minute = 0 Then
 
                     _ExctnTime.Add("")
 
                 Else
 
-                    _ExctnTime.Add(Datum.ToString("HH:mm"))
+                    _ExctnTime.Add(Datum.ToString("HH:mm:ss"))
 
                 End If
 
