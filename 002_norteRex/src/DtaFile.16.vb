@@ -203,7 +203,7 @@ Partial Public Class DtaFile
                                 End If
                                 data.AppendLine("<b>Betrag<br>ID</b></td><td width='13%'><b>Mandat<br>Datum</b></td><td valign='top'><b>Begleittext</b></td></tr>")
                             Else
-                                data.AppendLine("<tr><td width='30%' valign='top'><b>Kreditor</b></td><td width='20%'><b>BIC<br>IBAN</b></td><td width='12%'>")
+                                data.AppendLine("<tr><td width='30%' valign='top'><b>Kreditor</b></td><td width='20%'><b>IBAN<br>BIC</b></td><td width='12%'>")
                                 data.AppendLine("<b>Betrag<br>ID</b></td><td valign='top'><b>Begleittext</b></td></tr>")
                             End If
                         End If
