@@ -98,6 +98,23 @@ Public Class SepaTests
         Assert.Equal(3, Sepa.SumDaten)
     End Sub
 
+    ' A refused FileInit closes the block before it once; the retry must not close it again.
+    <Fact>
+    Public Sub RetryAfterRefusedBlock()
+        TrialBox.Demo()
+        Dim Sepa As New DtaFile.SEPA
+        Sepa.CreateFile("", "REF1", New Date(2025, 3, 4))
+        Assert.True(Sepa.FileInit("G", "Firma A", "Konto A", IBAN1, ""))
+        Sepa.FileAddRec("E1", 12.5, "Emp 1", IBAN2, "", "Rechnung 1")
+        Assert.False(Sepa.FileInit("G", "Firma A", "Konto B", "DE00370400440532013000", ""))
+        Assert.True(Sepa.FileInit("G", "Firma A", "Konto B", IBAN3, ""))
+        Sepa.FileAddRec("E2", 7, "Emp 2", IBAN2, "", "Rechnung 2")
+        Assert.True(Sepa.FileEnd())
+        Dim Root = Sepa.XMLDoc.DocumentElement
+        Assert.Equal({"REF1", "0002"}, Tags(Root, "PmtInfId"))
+        Assert.Equal({"2", "1", "1"}, Tags(Root, "NbOfTxs"))
+    End Sub
+
     <Theory>
     <InlineData(SEPAFormat.v30, "G", False, "pain.001.001.03", "BIC", "#text", "2025-03-04")>
     <InlineData(SEPAFormat.v37, "G", False, "pain.001.001.09", "BICFI", "Dt", "2025-03-04")>
