@@ -126,8 +126,9 @@ Partial Class clsKtoCheck
             KontoNr = ktoori
             CheckOK = Check_Methode_06(Mid(KontoNr, 4))
 
-            ' Each stage runs only after the previous one passed. ktoori keeps the filled number
-            ' because the loops consume KontoNr digit by digit.
+            ' Each stage runs only when the one before failed: KtoValid is 0, so If CheckOK holds
+            ' for any other result. ktoori keeps the filled number because the loops consume
+            ' KontoNr digit by digit.
             If CheckOK Then
                 KontoNr = ktoori
                 CheckOK = Check_Methode_06(Mid(KontoNr, 5))
@@ -244,8 +245,8 @@ Partial Class clsKtoCheck
         Dim PZ, Teiler, qs, qsg As Integer
 
         koono = KontoNr
-        ' The first seven characters must pass method 06 before the custom stages run. The seventh
-        ' character is their check digit.
+        ' Method 06 on the first seven characters comes first; the custom stages run only when it
+        ' fails. The seventh character is their check digit.
         CheckOK = Check_Methode_06(Left(KontoNr, 7))
         If CheckOK Then
             KontoNr = Left(KontoNr, 7)
@@ -523,7 +524,7 @@ Partial Class clsKtoCheck
         End If
 
 
-        ' Check_Methode_32 must also pass on the whole filled number.
+        ' Check_Methode_32 on the whole filled number runs only when this check fails.
         If CheckOK Then
             KontoNr = nKtoNr
 
@@ -693,8 +694,8 @@ Partial Class clsKtoCheck
         KontoNr = FillKontoNr(KontoNr)
 
 
-        ' A third character of "9" hands the whole filled number to method 51. Otherwise both 06
-        ' and 00 must pass from position 4.
+        ' A third character of "9" hands the whole filled number to method 51. Otherwise 06 runs
+        ' from position 4, and 00 from there only when 06 fails.
         If Mid(KontoNr, 3, 1) = "9" Then
             CheckOK = Check_Methode_51(KontoNr)
         Else
@@ -707,7 +708,7 @@ Partial Class clsKtoCheck
         Dim CheckOK As KtoResult = KtoResult.KtoInvalid
         KontoNr = FillKontoNr(KontoNr)
         CheckOK = Check_Methode_01(KontoNr)
-        ' The number must pass method 01 and then also method 06.
+        ' Method 06 runs only when method 01 fails.
         If CheckOK Then CheckOK = Check_Methode_06(KontoNr)
         Return CheckOK
     End Function
