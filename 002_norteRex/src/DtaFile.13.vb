@@ -311,12 +311,12 @@ Partial Public Class DtaFile
             ' UTC time with the "Z" suffix. The milliseconds are always written as ".000".
             Dim dtNow As Date = DateTime.Now.ToUniversalTime
 
-            Return FillString(CStr(dtNow.Year), 4, "0", 0) & "-" &
-                        FillString(CStr(dtNow.Month), 2, "0", 0) & "-" &
-                        FillString(CStr(dtNow.Day), 2, "0", 0) & "T" &
-                        FillString(CStr(dtNow.Hour), 2, "0", 0) & ":" &
-                        FillString(CStr(dtNow.Minute), 2, "0", 0) & ":" &
-                        FillString(CStr(dtNow.Second), 2, "0", 0) & ".000Z"
+            Return FillString(CStr(dtNow.Year), 4, "0", Ausrichtung.Rechts) & "-" &
+                        FillString(CStr(dtNow.Month), 2, "0", Ausrichtung.Rechts) & "-" &
+                        FillString(CStr(dtNow.Day), 2, "0", Ausrichtung.Rechts) & "T" &
+                        FillString(CStr(dtNow.Hour), 2, "0", Ausrichtung.Rechts) & ":" &
+                        FillString(CStr(dtNow.Minute), 2, "0", Ausrichtung.Rechts) & ":" &
+                        FillString(CStr(dtNow.Second), 2, "0", Ausrichtung.Rechts) & ".000Z"
 
         End Function
 

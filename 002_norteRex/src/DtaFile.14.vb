@@ -202,7 +202,7 @@ Partial Public Class DtaFile
             If RefId.Trim().Length > 0 Then
                 _paymentInfoIds(_PmtInfCount) = RefId.Trim()
             ElseIf _paymentInfoIds(_PmtInfCount).Length = 0 Then
-                _paymentInfoIds(_PmtInfCount) = modBasic.FillString(CStr(_PmtInfCount + 1), 4, "0", 0)
+                _paymentInfoIds(_PmtInfCount) = modBasic.FillString(CStr(_PmtInfCount + 1), 4, "0", Ausrichtung.Rechts)
             End If
 
             'batchbooking: pmtinfcount>0

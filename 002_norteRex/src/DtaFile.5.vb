@@ -286,7 +286,7 @@ Partial Public Class DtaFile
             ' The time is converted to UTC to match the Z suffix. The milliseconds are always
             ' written as .000.
             Dim du As DateTime = DateTime.Now.ToUniversalTime()
-            Return FillString(CStr(du.Year), 4, "0", 0) & "-" & FillString(CStr(du.Month), 2, "0", 0) & "-" & FillString(CStr(du.Day), 2, "0", 0) & "T" & FillString(CStr(du.Hour), 2, "0", 0) & ":" & FillString(CStr(du.Minute), 2, "0", 0) & ":" & FillString(CStr(du.Second), 2, "0", 0) & ".000Z"
+            Return FillString(CStr(du.Year), 4, "0", Ausrichtung.Rechts) & "-" & FillString(CStr(du.Month), 2, "0", Ausrichtung.Rechts) & "-" & FillString(CStr(du.Day), 2, "0", Ausrichtung.Rechts) & "T" & FillString(CStr(du.Hour), 2, "0", Ausrichtung.Rechts) & ":" & FillString(CStr(du.Minute), 2, "0", Ausrichtung.Rechts) & ":" & FillString(CStr(du.Second), 2, "0", Ausrichtung.Rechts) & ".000Z"
         End Function
 
 #End Region

@@ -231,7 +231,7 @@ Partial Public Class DtaFile
             If RefId.Trim.Length > 0 Then
                 PaymentInfoIds(_PmtInfCount) = RefId.Trim
             ElseIf PaymentInfoIds(_PmtInfCount).Length = 0 Then
-                PaymentInfoIds(_PmtInfCount) = modBasic.FillString(CStr(_PmtInfCount + 1), 4, "0", 0)
+                PaymentInfoIds(_PmtInfCount) = modBasic.FillString(CStr(_PmtInfCount + 1), 4, "0", Ausrichtung.Rechts)
             End If
             ' These Add calls rely on each list holding exactly _PmtInfCount entries before
             ' the call. That way the index _PmtInfCount below reaches the entry just added.
