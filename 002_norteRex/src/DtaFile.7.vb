@@ -114,7 +114,7 @@ BIC As String, RmtInf As String, MndtId As String, MndtDt As Date, SeqType As SE
         End If
 
         Dim XMLAdd As String = ""
-        Dim Loganmsg As String = ""
+        Dim DataLine As String = ""
         Select Case PaymentKind
             Case "G"
                 'incoming or normal payment
@@ -212,7 +212,7 @@ BIC As String, RmtInf As String, MndtId As String, MndtDt As Date, SeqType As SE
                 XMLAdd &= AddSpace(5) & "</CdtTrfTxInf>" & AddCrLf()
                 ' The first log field is the number of the current payment info. The amount is
                 ' shown with group separators, unlike in the XML.
-                Loganmsg = _PmtInfCount & "|" & PmtId & "|" & PmtAmt.ToString("###,##0.00") & " &euro;|" & CdtrNm & "|" & BIC &
+                DataLine = _PmtInfCount & "|" & PmtId & "|" & PmtAmt.ToString("###,##0.00") & " &euro;|" & CdtrNm & "|" & BIC &
                     "|" & IBAN & "|" & RmtInf & "|"
 
             Case Else
@@ -439,7 +439,7 @@ BIC As String, RmtInf As String, MndtId As String, MndtDt As Date, SeqType As SE
                 XMLAdd &= AddSpace(5) & "</DrctDbtTxInf>" & AddCrLf()
                 ' The log line is pipe-separated. The date is rearranged from yyyy-MM-dd into
                 ' dd.MM.yyyy by taking characters 8-9, 5-6 and 0-3.
-                Loganmsg = _PmtInfCount & "|" & PmtId & "|" & PmtAmt.ToString("###,##0.00") & " &euro;|" & DbtrNm & "|" & BIC & "|" &
+                DataLine = _PmtInfCount & "|" & PmtId & "|" & PmtAmt.ToString("###,##0.00") & " &euro;|" & DbtrNm & "|" & BIC & "|" &
                     IBAN & "|" & RmtInf & "|" & MndtId & "|" & MndtDatum.Substring(8, 2) & "." & MndtDatum.Substring(5, 2) & "." &
                     MndtDatum.Substring(0, 4) & "|" & target_SeqType & "|"
 
@@ -452,7 +452,7 @@ BIC As String, RmtInf As String, MndtId As String, MndtDt As Date, SeqType As SE
             _SumBetrag += PmtAmt
             _SumDatenLast += 1
             _SumBetragLast += PmtAmt
-            _Data.Add(Loganmsg)
+            _Data.Add(DataLine)
             _ErrCode = renvefenDTAErrCode.ErrorNone
             FileAddRec = True
         Else
