@@ -183,7 +183,7 @@ Partial Public Class DtaFile
             Else
                 ' Any remaining error stops here. Only ErrorSEPACalcIBANWarning goes on to the
                 ' standard calculation.
-                If (_ErrCode And _ErrCode) <> 0 Then
+                If _ErrCode <> 0 Then
                     If _ErrCode <> renvefenDTAErrCode.ErrorSEPACalcIBANWarning Then
                         CalcIBAN = False
                         'EXIT
