@@ -101,7 +101,7 @@ Partial Public Class DtaFile
             'EXIT
             If _IsValid = False Then
                 ' An error code that is already set is kept. BlzNotFound is only a default.
-                If _ErrCode = 0 Then _ErrCode = renvefenDTAErrCode.ErrorBlzNotFound
+                If _ErrCode = renvefenDTAErrCode.ErrorNone Then _ErrCode = renvefenDTAErrCode.ErrorBlzNotFound
                 Return False
             End If
 
@@ -183,7 +183,7 @@ Partial Public Class DtaFile
             Else
                 ' Any remaining error stops here. Only ErrorSEPACalcIBANWarning goes on to the
                 ' standard calculation.
-                If _ErrCode <> 0 Then
+                If _ErrCode <> renvefenDTAErrCode.ErrorNone Then
                     If _ErrCode <> renvefenDTAErrCode.ErrorSEPACalcIBANWarning Then
                         CalcIBAN = False
                         'EXIT

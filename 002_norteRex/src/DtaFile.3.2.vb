@@ -39,7 +39,7 @@ Partial Public Class DtaFile
         ' Exactly three or four leading zeros: drop two digits and append "00", so "0001234567"
         ' becomes "0123456700". This shifted form is tried before the number as given.
         If (Left(KontoNr, 3) = "000" And Mid(KontoNr, 4, 1) <> "0") Or (Left(KontoNr, 4) = "0000" And Mid(KontoNr, 5, 1) <> "0") Then
-          If kto13.CheckKonto(_bankCode, Mid(KontoNr, 3) & "00", _checkMethod) = 0 Then
+          If kto13.CheckKonto(_bankCode, Mid(KontoNr, 3) & "00", _checkMethod) = clsKtoCheck.KtoResult.KtoValid Then
             KontoNr = Mid(KontoNr, 3) & "00"
             retValue = True
           End If
@@ -47,14 +47,14 @@ Partial Public Class DtaFile
         ' Falls back to checking the number as given.
         If Not retValue Then
           retValue = True
-          If kto13.CheckKonto(_bankCode, KontoNr, _checkMethod) = 0 Then
+          If kto13.CheckKonto(_bankCode, KontoNr, _checkMethod) = clsKtoCheck.KtoResult.KtoValid Then
             ' A check result of 0 counts as a match, and a non-empty NewKontoNr replaces the
             ' number.
             If kto13.NewKontoNr.Length > 0 Then KontoNr = kto13.NewKontoNr
           Else
 
             If (Left(KontoNr, 3) = "000" And Mid(KontoNr, 4, 1) <> "0") Or (Left(KontoNr, 4) = "0000" And Mid(KontoNr, 5, 1) <> "0") Then
-              If kto13.CheckKonto(_bankCode, Mid(KontoNr, 3) & "00", _checkMethod) = 0 Then
+              If kto13.CheckKonto(_bankCode, Mid(KontoNr, 3) & "00", _checkMethod) = clsKtoCheck.KtoResult.KtoValid Then
                 KontoNr = Mid(KontoNr, 3) & "00"
               Else
                 _ErrCode = renvefenDTAErrCode.ErrorKtoInvalid
@@ -70,7 +70,7 @@ Partial Public Class DtaFile
       ElseIf _checkMethod = "76" Then
         Dim kto76 As New clsKtoCheck
         ' A failed check here leaves the number unchanged and does not reject it.
-        If kto76.CheckKonto(_bankCode, KontoNr, _checkMethod) = 0 Then
+        If kto76.CheckKonto(_bankCode, KontoNr, _checkMethod) = clsKtoCheck.KtoResult.KtoValid Then
           If kto76.NewKontoNr.Length > 0 Then
             KontoNr = kto76.NewKontoNr
           End If

@@ -44,7 +44,7 @@ Partial Public Class DtaFile
                         If Pruefziffer.NewKontoNr.Length > 0 Then
                             _ErrCode = renvefenDTAErrCode.ErrorSEPACalcIBANWarning
                             KontoNr = Pruefziffer.NewKontoNr
-                        ElseIf Pruefziffer.CheckKonto(_bankCode, Mid(KontoNr, 3) & "00", _checkMethod) = 0 Then
+                        ElseIf Pruefziffer.CheckKonto(_bankCode, Mid(KontoNr, 3) & "00", _checkMethod) = clsKtoCheck.KtoResult.KtoValid Then
                             _ErrCode = renvefenDTAErrCode.ErrorSEPACalcIBANWarning
                             If Left(KontoNr, 4) = "0000" Then
                                 KontoNr = Mid(KontoNr, 3) & "00"
@@ -178,7 +178,7 @@ Partial Public Class DtaFile
                                             KontoNr = Pruefziffer.NewKontoNr
                                         Else
                                             'Testen der umgekehrten Version ob command ok ist
-                                            If Pruefziffer.CheckKonto(_bankCode, Mid(KontoNr, 3) & "00", _checkMethod) = 0 Then
+                                            If Pruefziffer.CheckKonto(_bankCode, Mid(KontoNr, 3) & "00", _checkMethod) = clsKtoCheck.KtoResult.KtoValid Then
                                                 If Pruefziffer.NewKontoNr.Length = 0 Then
                                                     KontoNr = Mid(KontoNr, 3) & "00"
                                                 End If
@@ -214,7 +214,7 @@ Partial Public Class DtaFile
                             CheckAccountNumberGeneralStrict = False
                         ElseIf Pruefziffer.NewKontoNr.Length > 0 Then
                             KontoNr = Pruefziffer.NewKontoNr
-                        ElseIf Pruefziffer.CheckKonto(_bankCode, Mid(KontoNr, 3) & "00", "63") = 0 Then
+                        ElseIf Pruefziffer.CheckKonto(_bankCode, Mid(KontoNr, 3) & "00", "63") = clsKtoCheck.KtoResult.KtoValid Then
                             If Pruefziffer.NewKontoNr.Length = 0 Then
                                 KontoNr = Mid(KontoNr, 3) & "00"
                             End If

@@ -392,12 +392,12 @@ Partial Class clsKtoCheck
         ' Result 0 skips the fallback. The fallback runs only for numbers starting with "00" and
         ' not ending in "00": it drops the two leading zeros and appends "00", then checks
         ' positions 2 to 8 again.
-        If Check_Methode_13 = 0 Then
+        If Check_Methode_13 = KtoResult.KtoValid Then
         ElseIf (Right(KontoNr, 2) <> "00") And (Left(KontoNr, 2) = "00") Then
             ' Ersatzverfahren
             KontoNr = Mid(KontoNr, 3) & "00"
             Check_Methode_13 = Check_Methode_00(Mid(KontoNr, 2, 7))
-            If Check_Methode_13 = 0 Then
+            If Check_Methode_13 = KtoResult.KtoValid Then
                 ' This is the only place _NewKontoNr is written. It is set only when the shifted
                 ' number also yields 0; on every other path it keeps whatever it held before.
                 _NewKontoNr = KontoNr

@@ -456,7 +456,7 @@ Partial Friend Class clsKtoCheck
     ' Pruefung in Standard-Methode
     If Left(KontoNr, 1) = "0" Then
       Check_Methode_63 = Check_Methode_00(Mid(KontoNr, 2, 7))
-      If Check_Methode_63 <> 0 Then
+      If Check_Methode_63 <> KtoResult.KtoValid Then
         If Left(KontoNr, 3) = "000" Then
           Check_Methode_63 = Check_Methode_00(Mid(KontoNr, 4, 7))
           If Check_Methode_63 = KtoResult.KtoValid Then

@@ -24,9 +24,9 @@ Partial Friend Class clsKtoCheck
         ' Method 00 runs on digits 4 to 10 and then on digits 5 to 10. A result of 0 from either
         ' one ends the method.
         Check_Methode_73 = Check_Methode_00(Microsoft.VisualBasic.Mid(KontoNr, 4))
-        If Check_Methode_73 = 0 Then Exit Function
+        If Check_Methode_73 = KtoResult.KtoValid Then Exit Function
         Check_Methode_73 = Check_Methode_00(Microsoft.VisualBasic.Mid(KontoNr, 5))
-        If Check_Methode_73 = 0 Then Exit Function
+        If Check_Methode_73 = KtoResult.KtoValid Then Exit Function
         ' As a last resort, digit 10 is checked against digits 5 to 9 weighted 2, 1, 2, 1, 2 from
         ' the right, with modulus 7.
         KontoNr = Microsoft.VisualBasic.Mid(KontoNr, 5)
@@ -226,7 +226,7 @@ Partial Friend Class clsKtoCheck
         If ProdukSum Mod 11 = 0 Then Check_Methode_77 = KtoResult.KtoValid
         ' The second try weights digits 6 to 10 by 5, 4, 3, 4, 5. Running the loop backwards does
         ' not change the sum.
-        If Check_Methode_77 <> 0 Then
+        If Check_Methode_77 <> KtoResult.KtoValid Then
             ' Vorsatzziffer 54345
             ProdukSum = 0
             Vorsatz = "54345"
@@ -370,13 +370,13 @@ Partial Friend Class clsKtoCheck
         Else
             Stelle = Val(Microsoft.VisualBasic.Right(KontoNr, 1))
             KontoNr = SAVKtoNr
-            ' Methods 32 and 33 run in order, each only while the result is nonzero. A modulus 7
-            ' test on digits 5 to 10 comes last.
+            ' Methods 32 and 33 run in order, each only while the result is not KtoValid. A
+            ' modulus 7 test on digits 5 to 10 comes last.
             Check_Methode_83 = Check_Methode_32(KontoNr)
-            If Check_Methode_83 <> 0 Then
+            If Check_Methode_83 <> KtoResult.KtoValid Then
                 KontoNr = SAVKtoNr
                 Check_Methode_83 = Check_Methode_33(KontoNr)
-                If Check_Methode_83 <> 0 Then
+                If Check_Methode_83 <> KtoResult.KtoValid Then
                     KontoNr = Microsoft.VisualBasic.Mid(SAVKtoNr, 5)
                     Stelle = Val(Microsoft.VisualBasic.Right(KontoNr, 1))
                     ' Modulus 7 cannot yield a check digit of 7 or more, so such a digit is
@@ -421,7 +421,7 @@ Partial Friend Class clsKtoCheck
         ' Method 06 on digits 5 to 10 runs first. Next comes modulus 7 with weights 2 to 6, and
         ' then modulus 10 with weights 2, 1 and no digit sum.
         Check_Methode_84 = Check_Methode_06(Microsoft.VisualBasic.Mid(KontoNr, 5))
-        If Check_Methode_84 <> 0 Then
+        If Check_Methode_84 <> KtoResult.KtoValid Then
             KontoNr = Microsoft.VisualBasic.Mid(SAVKtoNr, 5)
             Stelle = Val(Microsoft.VisualBasic.Right(KontoNr, 1))
             KontoNr = Microsoft.VisualBasic.Left(KontoNr, Len(KontoNr) - 1)
@@ -439,7 +439,7 @@ Partial Friend Class clsKtoCheck
         End If
         ' This runs only if the modulus 7 test also failed. CheckSum is reset because the previous
         ' loop left its total.
-        If Check_Methode_84 <> 0 Then
+        If Check_Methode_84 <> KtoResult.KtoValid Then
             KontoNr = Microsoft.VisualBasic.Mid(SAVKtoNr, 5)
             Stelle = Val(Microsoft.VisualBasic.Right(KontoNr, 1))
             KontoNr = Microsoft.VisualBasic.Left(KontoNr, Len(KontoNr) - 1)
@@ -478,8 +478,8 @@ Partial Friend Class clsKtoCheck
         ' Method 06 on digits 4 to 10 comes first, then method 33 on the full number, and the
         ' modulus 7 test on digits 5 to 10 runs last.
         Check_Methode_85 = Check_Methode_06(Microsoft.VisualBasic.Mid(KontoNr, 4))
-        If Check_Methode_85 <> 0 Then Check_Methode_85 = Check_Methode_33(KontoNr)
-        If Check_Methode_85 <> 0 Then
+        If Check_Methode_85 <> KtoResult.KtoValid Then Check_Methode_85 = Check_Methode_33(KontoNr)
+        If Check_Methode_85 <> KtoResult.KtoValid Then
             KontoNr = SAVKtoNr
             KontoNr = Microsoft.VisualBasic.Mid(KontoNr, 5)
             Stelle = Val(Microsoft.VisualBasic.Right(KontoNr, 1))
@@ -510,12 +510,12 @@ Partial Friend Class clsKtoCheck
         Check_Methode_86 = KtoResult.KtoInvalid
         KontoNr = FillKontoNr(KontoNr)
         ' A third digit of 9 selects method 51. Otherwise method 00 on digits 4 to 10 runs, with
-        ' method 32 on the full number only if that result is nonzero.
+        ' method 32 on the full number only if that result is not KtoValid.
         If Microsoft.VisualBasic.Mid(KontoNr, 3, 1) = "9" Then
             Check_Methode_86 = Check_Methode_51(KontoNr)
         Else
             Check_Methode_86 = Check_Methode_00(Microsoft.VisualBasic.Mid(KontoNr, 4))
-            If Check_Methode_86 <> 0 Then Check_Methode_86 = Check_Methode_32(KontoNr)
+            If Check_Methode_86 <> KtoResult.KtoValid Then Check_Methode_86 = Check_Methode_32(KontoNr)
         End If
     End Function
 
@@ -651,10 +651,11 @@ Partial Friend Class clsKtoCheck
             If CheckZiffer = GewichtA(10) Then Check_Methode_87 = KtoResult.KtoValid
         End If
         ' The fallbacks run in order: method 33 on digits 5 to 10, then a modulus 7 test, then
-        ' method 06 on digits 4 to 10. Each later step runs only while the result is nonzero.
+        ' method 06 on digits 4 to 10. Each later step runs only while the result is not
+        ' KtoValid.
         If Check_Methode_87 = KtoResult.KtoInvalid Then
             Check_Methode_87 = Check_Methode_33(Microsoft.VisualBasic.Mid(KontoNr, 5))
-            If Check_Methode_87 <> 0 Then
+            If Check_Methode_87 <> KtoResult.KtoValid Then
                 ' Digit 10 is the check digit, and digits 5 to 9 are weighted 2 to 6 from the
                 ' right.
                 Stelle = Val(Microsoft.VisualBasic.Right(KontoNr, 1))
@@ -675,7 +676,7 @@ Partial Friend Class clsKtoCheck
                 CheckZiffer = 7 - (CheckSum Mod 7)
                 If CheckSum Mod 7 = 0 Then CheckZiffer = 0
                 If CheckZiffer = Stelle Then Check_Methode_87 = KtoResult.KtoValid
-                If Check_Methode_87 <> 0 Then
+                If Check_Methode_87 <> KtoResult.KtoValid Then
                     Check_Methode_87 = Check_Methode_06(Microsoft.VisualBasic.Mid(SAVKtoNr, 4))
                 End If
             End If
